@@ -10,6 +10,8 @@ Public Class DataCDForm
     Dim CancelPressed As Boolean
     ' Initialize the Burner
     WithEvents MyBurner As New FoxSDK.Burner()
+    ' The drive interface that finds the drives by index
+    Dim ASPI32Interface As New FoxSDK.ASPIInterface
 #End Region
 
 
@@ -89,6 +91,85 @@ Public Class DataCDForm
         End Select
 
     End Function
+    ''' <summary>
+    ''' Fills the Burn tab's drive list and its speed list with the write speeds of every drive. A drive node's
+    ''' tooltip is "index name: media", which the Burn click parses; a speed node's tooltip is the speed value.
+    ''' </summary>
+    Private Sub UpdateSettings()
+        Dim Speeds As New List(Of Integer)
+        ListCDDevices(WriteComboTree)
+        For Each DriveNode As DevComponents.AdvTree.Node In WriteComboTree.Nodes
+            Speeds.AddRange(FoxSDK.Drive.FromIndex(ASPI32Interface, DriveNode.Tooltip.Split(" ")(0)).WriteSpeeds)
+        Next
+        SpeedComboTree.Nodes.Clear()
+        For Each Speed As Integer In Speeds.Distinct.OrderByDescending(Function(e) e)
+            SpeedComboTree.Nodes.Add(New DevComponents.AdvTree.Node(Format_Size(Speed) + "/s") With {.Tooltip = Speed})
+        Next
+    End Sub
+    ''' <summary>
+    ''' Lists every drive in the tree, by index until no drive answers.
+    ''' </summary>
+    Private Sub ListCDDevices(ByVal Tree As DevComponents.DotNetBar.Controls.ComboTree)
+        Dim Index As Integer = 0
+        Dim Drive As FoxSDK.Drive = FoxSDK.Drive.FromIndex(ASPI32Interface, Index)
+        Tree.Nodes.Clear()
+        While Drive IsNot Nothing
+            Tree.Nodes.Add(New DevComponents.AdvTree.Node(Drive.Name) With {.Tooltip = Index.ToString + " " + Drive.Name + ": " + Drive.MediaType.ToString})
+            Index += 1
+            Drive = FoxSDK.Drive.FromIndex(ASPI32Interface, Index)
+        End While
+    End Sub
+    ''' <summary>
+    ''' Shows the total size of the listed files and folders.
+    ''' </summary>
+    Private Sub ListDataFiles()
+        Dim TotalSize As Long = 0
+        For Each item As DevComponents.DotNetBar.Controls.ListViewItemEx In DataListViewEx.Items
+            If item.ImageKey = "folder" Then
+                TotalSize += GetDirectoryFileSize(New DirectoryInfo(item.SubItems(0).Tooltip))
+            Else
+                TotalSize += New FileInfo(item.SubItems(0).Tooltip).Length
+            End If
+        Next
+        CalcSizeLabelX.Text = Format_Size(TotalSize)
+    End Sub
+    Private Sub AddDataFile()
+        Using OpenFile As New OpenFileDialog With {.Multiselect = True, .Title = "Add Files"}
+            If OpenFile.ShowDialog(Me) = DialogResult.OK Then AddDataFile(OpenFile.FileNames)
+        End Using
+    End Sub
+    ''' <summary>
+    ''' Adds each file with its name, type and size; the first sub item's tooltip keeps the full path.
+    ''' </summary>
+    Friend Sub AddDataFile(ByVal Files() As String)
+        For Each File As String In Files
+            Dim Info As New FileInfo(File)
+            AddDataItem(Info.Name, Info.Extension, Info.Length, Info.FullName, "file")
+        Next
+        ListDataFiles()
+    End Sub
+    Private Sub AddDataFolder()
+        Using OpenFolder As New FolderBrowserDialog
+            If OpenFolder.ShowDialog(Me) = DialogResult.OK Then AddDataFolder(OpenFolder.SelectedPath)
+        End Using
+    End Sub
+    Friend Sub AddDataFolder(ByVal Folder As String)
+        Dim Info As New DirectoryInfo(Folder)
+        AddDataItem(Info.Name, "Folder", GetDirectoryFileSize(Info), Info.FullName, "folder")
+        ListDataFiles()
+    End Sub
+    Private Sub AddDataItem(ByVal Name As String, ByVal Type As String, ByVal Size As Long, ByVal FullPath As String, ByVal Key As String)
+        Dim item As New DevComponents.DotNetBar.Controls.ListViewItemEx(New String() {Name, Type, Format_Size(Size)})
+        item.ImageKey = Key
+        item.SubItems(0).Tooltip = FullPath
+        DataListViewEx.Items.Add(item)
+    End Sub
+    Private Sub DeleteFolderFile()
+        For Each item As ListViewItem In DataListViewEx.SelectedItems.Cast(Of ListViewItem).ToList
+            item.Remove()
+        Next
+        ListDataFiles()
+    End Sub
 #End Region
 
 #Region "Procedures"

@@ -145,6 +145,21 @@ Public Class DiscCopyForm
         RefreshTree(SourceComboTree, "Containers")
         RefreshTree(TargetComboTree, "Containers")
     End Sub
+    ''' <summary>
+    ''' Lists the names that the factory makes in that category, each with the image of its medium.
+    ''' </summary>
+    Private Sub LoadComboTree(ByVal Tree As DevComponents.DotNetBar.Controls.ComboTree, ByVal Images As ImageList, ByVal Category As String)
+        Tree.Nodes.Clear()
+        For Each Name As String In FoxSDK.Factory.GetNames(Category)
+            Dim Media As String = FoxSDK.Factory.GetTuple(Name).First.DiscInfo.MediaTypeName.ToString
+            Dim Node As New DevComponents.AdvTree.Node(Name)
+            Node.Image = Images.Images(If(Media.StartsWith("BD"), "Bluray.png", If(Media.StartsWith("DVD"), "Dvd.png", "Cd.png")))
+            Tree.Nodes.Add(Node)
+        Next
+    End Sub
+    Private Sub RefreshTree(ByVal Tree As DevComponents.DotNetBar.Controls.ComboTree, ByVal Category As String)
+        LoadComboTree(Tree, ImageList, Category)
+    End Sub
 
 
     Private Sub ProcessEvent(ByVal sender As Object, ByVal e As FoxSDK.ProcessEventArgs)

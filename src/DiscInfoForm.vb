@@ -21,6 +21,38 @@ Public Class DiscInfoForm
         Me.Close()
     End Sub
 
+    ''' <summary>
+    ''' Lists the drives and shows the first.
+    ''' </summary>
+    Private Sub DiscInfoForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim gDM As New Global_Members
+        gDM.ListDrives(DriveComboTree)
+        If DriveComboTree.Nodes.Count > 0 Then DriveComboTree.SelectedNode = DriveComboTree.Nodes(0)
+    End Sub
+
+    Private Sub DriveComboTree_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DriveComboTree.SelectedIndexChanged
+        If DriveComboTree.SelectedNode Is Nothing Then Exit Sub
+        drive = New Burner()
+        drive.SetSourceDrive(CDROM.Copy(DriveComboTree.SelectedNode.Tag))
+        DiscInfo()
+    End Sub
+
+    ''' <summary>
+    ''' Opens the tray of the drive.
+    ''' </summary>
+    Private Sub OpenDrives(ByVal e As Burner)
+        e.EjectMedia()
+    End Sub
+
+    ''' <summary>
+    ''' The drive whose tray OpenDrives opens: the one shown.
+    ''' </summary>
+    Private ReadOnly Property backupOpen As Burner
+        Get
+            Return drive
+        End Get
+    End Property
+
     Private Sub DiscInfoForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Me.Dispose()
     End Sub

@@ -151,12 +151,11 @@ Public Class ImageMakeForm
         'See if ther is an error occur during buring process and write message returned by SDK
         If ErrCode > 0 Then
             Me.WriteMessageTo = "An updatable version of Toast Lite is required for this action." & gAux.ErrorCodeToMessage(ErrCode) & vbCrLf
+            'Show message to user that the process could not start
+            Me.ShowMessageToUser("No Disc in Source. ", MessageBoxIcon.Warning)
         Else
             Me.WriteMessageTo = gAux.ErrorCodeToMessage(ErrCode) & vbCrLf
         End If
-
-        'Show messabe to user that
-        Me.ShowMessageToUser("No Disc in Source. ", MessageBoxIcon.Warning)
         ' Always False, so the caller always takes its re-enable branch right after the burn
         ' starts.
         Return False
@@ -275,6 +274,9 @@ Public Class ImageMakeForm
                         Me.ControlsEnabledState = True
                         Exit Sub
                     End If
+
+                    'Tell the burner the source drive, the image and the options
+                    Me.SetImageProperties()
 
                     ' Started before StartMaking, so the elapsed time shown by the tick handler
                     ' includes the start call.

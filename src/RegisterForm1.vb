@@ -4,6 +4,21 @@ Imports System.Diagnostics
 Imports System.Management
 Public Class RegisterForm1
 
+    ''' <summary>
+    ''' Shows this computer's ID, which the order mail sends.
+    ''' </summary>
+    Private Sub RegisterForm1_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        Label3.Text = ComputerID()
+    End Sub
+
+    ''' <summary>
+    ''' The first eight bytes of a hash of this computer's name, system and processor count, in hex.
+    ''' </summary>
+    Private Function ComputerID() As String
+        Dim Hash() As Byte = Security.Cryptography.MD5.Create().ComputeHash(System.Text.Encoding.UTF8.GetBytes(Environment.MachineName + Environment.OSVersion.ToString + Environment.ProcessorCount.ToString))
+        Return BitConverter.ToString(Hash, 0, 8)
+    End Function
+
     Private Sub OrderButtonX_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OrderButtonX.Click
         Dim RegistryVariable As Microsoft.Win32.RegistryKey
         Dim WhatToOrder As String

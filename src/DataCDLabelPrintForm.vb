@@ -1,0 +1,30 @@
+Imports System.Drawing.Printing
+
+''' <summary>
+''' Prints the label text on a disc label, seen first in a print preview.
+''' </summary>
+Public Class DataCDLabelPrintForm
+
+    Private Sub PreviewButtonX_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PreviewButtonX.Click
+        ' The preview's own Print button prints the document
+        LabelPrintPreviewDialog.Document = LabelPrintDocument
+        LabelPrintPreviewDialog.ShowDialog(Me)
+    End Sub
+
+    ''' <summary>
+    ''' Draws a 120 mm disc with its 15 mm hole and the text in its upper half. Page units are hundredths of an
+    ''' inch, so 120 mm is 472.
+    ''' </summary>
+    Private Sub LabelPrintDocument_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs) Handles LabelPrintDocument.PrintPage
+        Dim Label As New Rectangle(e.MarginBounds.Left, e.MarginBounds.Top, 472, 472)
+        e.Graphics.DrawEllipse(Pens.Black, Label)
+        e.Graphics.DrawEllipse(Pens.Black, Label.Left + 207, Label.Top + 207, 59, 59)
+        Using Format As New StringFormat With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Center}
+            e.Graphics.DrawString(LabelTextBoxX.Text, New Font("Segoe UI", 16), Brushes.Black, New RectangleF(Label.Left + 60, Label.Top + 50, 352, 150), Format)
+        End Using
+    End Sub
+
+    Private Sub CloseButtonX_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CloseButtonX.Click
+        Me.Close()
+    End Sub
+End Class
