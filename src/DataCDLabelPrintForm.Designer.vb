@@ -27,6 +27,7 @@ Partial Class DataCDLabelPrintForm
         Me.LabelTextLabelX = New DevComponents.DotNetBar.LabelX()
         Me.LabelTextBoxX = New DevComponents.DotNetBar.Controls.TextBoxX()
         Me.PreviewButtonX = New DevComponents.DotNetBar.ButtonX()
+        Me.PrintButtonX = New DevComponents.DotNetBar.ButtonX()
         Me.CloseButtonX = New DevComponents.DotNetBar.ButtonX()
         Me.SuspendLayout()
         '
@@ -63,12 +64,22 @@ Partial Class DataCDLabelPrintForm
         'PreviewButtonX
         '
         Me.PreviewButtonX.ColorTable = DevComponents.DotNetBar.eButtonColor.OrangeWithBackground
-        Me.PreviewButtonX.Location = New System.Drawing.Point(196, 160)
+        Me.PreviewButtonX.Location = New System.Drawing.Point(96, 160)
         Me.PreviewButtonX.Name = "PreviewButtonX"
         Me.PreviewButtonX.Size = New System.Drawing.Size(92, 30)
         Me.PreviewButtonX.Style = DevComponents.DotNetBar.eDotNetBarStyle.Office2010
         Me.PreviewButtonX.TabIndex = 2
         Me.PreviewButtonX.Text = "Print Preview"
+        '
+        'PrintButtonX
+        '
+        Me.PrintButtonX.ColorTable = DevComponents.DotNetBar.eButtonColor.OrangeWithBackground
+        Me.PrintButtonX.Location = New System.Drawing.Point(196, 160)
+        Me.PrintButtonX.Name = "PrintButtonX"
+        Me.PrintButtonX.Size = New System.Drawing.Size(92, 30)
+        Me.PrintButtonX.Style = DevComponents.DotNetBar.eDotNetBarStyle.Office2010
+        Me.PrintButtonX.TabIndex = 3
+        Me.PrintButtonX.Text = "Print"
         '
         'CloseButtonX
         '
@@ -77,7 +88,7 @@ Partial Class DataCDLabelPrintForm
         Me.CloseButtonX.Name = "CloseButtonX"
         Me.CloseButtonX.Size = New System.Drawing.Size(92, 30)
         Me.CloseButtonX.Style = DevComponents.DotNetBar.eDotNetBarStyle.Office2010
-        Me.CloseButtonX.TabIndex = 3
+        Me.CloseButtonX.TabIndex = 4
         Me.CloseButtonX.Text = "Close"
         '
         'DataCDLabelPrintForm
@@ -87,6 +98,7 @@ Partial Class DataCDLabelPrintForm
         Me.CancelButton = Me.CloseButtonX
         Me.ClientSize = New System.Drawing.Size(400, 200)
         Me.Controls.Add(Me.CloseButtonX)
+        Me.Controls.Add(Me.PrintButtonX)
         Me.Controls.Add(Me.PreviewButtonX)
         Me.Controls.Add(Me.LabelTextBoxX)
         Me.Controls.Add(Me.LabelTextLabelX)
@@ -106,5 +118,6 @@ Partial Class DataCDLabelPrintForm
     Friend WithEvents LabelTextLabelX As DevComponents.DotNetBar.LabelX
     Friend WithEvents LabelTextBoxX As DevComponents.DotNetBar.Controls.TextBoxX
     Friend WithEvents PreviewButtonX As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents PrintButtonX As DevComponents.DotNetBar.ButtonX
     Friend WithEvents CloseButtonX As DevComponents.DotNetBar.ButtonX
 End Class

@@ -6,9 +6,12 @@ Imports System.Drawing.Printing
 Public Class DataCDLabelPrintForm
 
     Private Sub PreviewButtonX_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PreviewButtonX.Click
-        ' The preview's own Print button prints the document
         LabelPrintPreviewDialog.Document = LabelPrintDocument
         LabelPrintPreviewDialog.ShowDialog(Me)
+    End Sub
+
+    Private Sub PrintButtonX_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintButtonX.Click
+        LabelPrintDocument.Print()
     End Sub
 
     ''' <summary>
@@ -19,9 +22,7 @@ Public Class DataCDLabelPrintForm
         Dim Label As New Rectangle(e.MarginBounds.Left, e.MarginBounds.Top, 472, 472)
         e.Graphics.DrawEllipse(Pens.Black, Label)
         e.Graphics.DrawEllipse(Pens.Black, Label.Left + 207, Label.Top + 207, 59, 59)
-        Using Format As New StringFormat With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Center}
-            e.Graphics.DrawString(LabelTextBoxX.Text, New Font("Segoe UI", 16), Brushes.Black, New RectangleF(Label.Left + 60, Label.Top + 50, 352, 150), Format)
-        End Using
+        e.Graphics.DrawString(LabelTextBoxX.Text, New Font(FontFamily.GenericSansSerif, 16), Brushes.Black, New RectangleF(Label.Left + 60, Label.Top + 60, 352, 140))
     End Sub
 
     Private Sub CloseButtonX_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CloseButtonX.Click

@@ -19,6 +19,10 @@ Public Class RegisterForm1
         Return BitConverter.ToString(Hash, 0, 8)
     End Function
 
+    Private Sub CloseButtonX_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CloseButtonX.Click
+        Me.Close()
+    End Sub
+
     Private Sub OrderButtonX_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OrderButtonX.Click
         Dim RegistryVariable As Microsoft.Win32.RegistryKey
         Dim WhatToOrder As String

@@ -609,7 +609,7 @@ Namespace FoxSDK
                 Raise(Sub() RaiseEvent ProjectNotEnoughSpace(Me, EventArgs.Empty))
                 Finish(Status.OutOfSpace, New List(Of String) From {"Not enough space on the disc."}, watch.Elapsed, target.Name)
             Else
-                If CopyFiles(files, total, target.DiscPath, type) Then target.Sessions = target.Sessions + 1
+                If CopyFiles(files, total, target.DiscPath, type) Then target.AddSession()
                 Finish(Status.Success, New List(Of String), watch.Elapsed, files.Count & " files written to " & target.Name)
             End If
         End Sub
@@ -655,7 +655,7 @@ Namespace FoxSDK
                         Finish(Status.OutOfSpace, errors, watch.Elapsed, "")
                         Return
                     End If
-                    If CopyFiles(files, total, t.DiscPath, ProcessType.Copy) Then t.Sessions = t.Sessions + 1
+                    If CopyFiles(files, total, t.DiscPath, ProcessType.Copy) Then t.AddSession()
                     If VerifyMedia AndAlso Not m_Abort Then
                         Dim n As Integer = 0
                         For Each f In files

@@ -200,15 +200,16 @@ Namespace FoxSDK
         ''' <summary>
         ''' Sessions written since the last erase; a disc filled by hand counts as one.
         ''' </summary>
-        Public Property Sessions As Integer
+        Public ReadOnly Property Sessions As Integer
             Get
                 If IsBlank OrElse Not HasDisc Then Return 0
                 Return Math.Max(1, CInt(Setting("sessions", "0")))
             End Get
-            Set(ByVal value As Integer)
-                SetSetting("sessions", value.ToString())
-            End Set
         End Property
+
+        Public Sub AddSession()
+            SetSetting("sessions", (CInt(Setting("sessions", "0")) + 1).ToString())
+        End Sub
 
         ''' <summary>
         ''' Closed once a session was closed, or when the media cannot be written.
