@@ -14,7 +14,6 @@ Namespace FoxSDK
 
     Public Enum WriteMethod
         SessionAtOnce
-        TrackAtOnce
     End Enum
 
     Public Enum Status
