@@ -6,8 +6,11 @@ Imports System.Drawing.Printing
 Public Class DataCDLabelPrintForm
 
     Private Sub PreviewButtonX_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PreviewButtonX.Click
+        ' Mono's preview leaves its own print controller on the document; Print needs the one it had.
+        Dim Controller As PrintController = LabelPrintDocument.PrintController
         LabelPrintPreviewDialog.Document = LabelPrintDocument
         LabelPrintPreviewDialog.ShowDialog(Me)
+        LabelPrintDocument.PrintController = Controller
     End Sub
 
     Private Sub PrintButtonX_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintButtonX.Click

@@ -11,7 +11,7 @@ Public Class DriveDataForm
         DriveListViewEx.Items.Clear()
         While Drive IsNot Nothing
             Dim DriveDisc As Disc = Disc.FromDrive(Drive)
-            DriveListViewEx.Items.Add(New ListViewItem(New String() {Drive.Name, Drive.MediaType.ToString, ToMB(DriveDisc.Capacity), ToMB(DriveDisc.DiscInfo.FreeSpace),
+            DriveListViewEx.Items.Add(New ListViewItem(New String() {Drive.Name, Drive.MediaType.ToString, ToMB(DriveDisc.Capacity), DriveDisc.DiscInfo.FreeSpace.ToString("N0") + " MB",
                 (Drive.ReadSpeed / 1000).ToString("N0") + " KB/s", (Drive.WriteSpeeds.Max / 1000).ToString("N0") + " KB/s"}))
             Index += 1
             Drive = Drive.FromIndex(New ASPIInterface, Index)

@@ -362,7 +362,8 @@ Namespace FoxSDK
         End Function
 
         Public Shared Function GetTuple(ByVal name As String) As IEnumerable(Of IDisc)
-            Dim f As DriveFolder = DriveFolder.All().First(Function(d) d.Name = name)
+            ' A name that names no drive gives a drive folder that does not exist, so it holds no disc.
+            Dim f As DriveFolder = If(DriveFolder.All().FirstOrDefault(Function(d) d.Name = name), New DriveFolder(IO.Path.Combine(DriveFolder.Root, "no drive")))
             Return New IDisc() {New Disc(f)}
         End Function
     End Class
@@ -412,9 +413,10 @@ Namespace FoxSDK
         ''' </summary>
         Public Sub Update()
             Dim used As Long = Folder.Used
+            ' The spaces are in whole megabytes (1,048,576 bytes).
             m_Info = New DiscInfo With {.MediaTypeName = Folder.Media, .UPC_EANCode = Folder.Setting("upc", ""),
-                .VendorID = Text.Encoding.ASCII.GetBytes(Folder.Setting("vendor", "")), .UsedSpace = used,
-                .TotalSpace = If(Folder.HasDisc, Folder.Capacity, 0), .FreeSpace = If(Folder.HasDisc, Folder.Capacity - used, 0)}
+                .VendorID = Text.Encoding.ASCII.GetBytes(Folder.Setting("vendor", "")), .UsedSpace = used \ 1048576,
+                .TotalSpace = If(Folder.HasDisc, Folder.Capacity, 0) \ 1048576, .FreeSpace = If(Folder.HasDisc, Folder.Capacity - used, 0) \ 1048576}
             If Not Folder.HasDisc Then
                 m_Info.DiscStatus = DiscStatus.NOT_APPLICABLE
             ElseIf Folder.Closed Then

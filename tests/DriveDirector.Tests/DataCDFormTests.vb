@@ -41,6 +41,16 @@ Public Class DataCDFormTests
     End Sub
 
     <Fact>
+    Public Sub LabelPrintAfterAPreviewGoesToThePrinterAgain()
+        Dim form As New DataCDLabelPrintForm
+        form.Show()
+        WhenShown("PrintPreviewDialog")
+        form.PreviewButtonX.PerformClick()
+        Assert.False(form.LabelPrintDocument.PrintController.IsPreview)
+        form.Close()
+    End Sub
+
+    <Fact>
     Public Sub FormatSizeOfBothFormsUsesBinaryUnits()
         Threading.Thread.CurrentThread.CurrentCulture = CultureInfo.InvariantCulture
         Dim cd As New DataCDForm, dvd As New DataDVDForm

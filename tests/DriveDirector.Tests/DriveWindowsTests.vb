@@ -22,6 +22,17 @@ Public Class DriveWindowsTests
     End Sub
 
     <Fact>
+    Public Sub CopyWithNoDriveChosenReportsTheErrorAndEnds()
+        AddDrive(NewDrivesRoot(), "Target", CD)
+        Dim form As DiscCopyForm = Forms.DiscCopyForm
+        form.Show()
+        form.CopyButtonX.PerformClick()
+        Assert.Contains("ERRORS: 1" + Environment.NewLine + "COPY FINISHED.", TextOf(form, "ReportTextBoxX"))
+        Assert.True(form.CopyButtonX.Enabled)
+        form.Close()
+    End Sub
+
+    <Fact>
     Public Sub CancelAbortsTheRunningCopyAndClosesTheWindow()
         Dim root As String = NewDrivesRoot()
         Dim source As String = AddDrive(root, "Source", CD)
@@ -63,8 +74,8 @@ Public Class DriveWindowsTests
         Assert.Equal("CD RW", TextOf(form, "labelMedium"))
         Assert.Equal("2", TextOf(form, "labelSessions"))
         Assert.Equal("2", TextOf(form, "labelTracks"))
-        Assert.Equal("5", TextOf(form, "labelUsedSpace"))
-        Assert.Equal("737279995", TextOf(form, "labelFreeSpace"))
+        Assert.Equal("0", TextOf(form, "labelUsedSpace"))
+        Assert.Equal("703", TextOf(form, "labelFreeSpace"))
         Assert.Equal("HS (40X) - 4.1 MB/s", TextOf(form, "MaxReadLabel"))
         Dim session As TreeNode = form.DiscInfoTreeView.Nodes(1)
         Assert.Equal("Session 2 - Data Mode 1", session.Text)

@@ -42,7 +42,7 @@ Public Class NewWindowsTests
         Dim closed As List(Of String) = WhenShown("DriveDataForm",
             Sub(f)
                 Dim rows = DirectCast(f, DriveDataForm).DriveListViewEx.Items.Cast(Of ListViewItem).Select(Function(i) String.Join("|", i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text))).ToList()
-                Assert.Equal({"CdWriter|CDRW|703.13 MB|703.12 MB|4,233 KB/s|1,764 KB/s", "DvdWriter|DVDR|4,482.63 MB|0.00 MB|11,080 KB/s|11,080 KB/s"}, rows)
+                Assert.Equal({"CdWriter|CDRW|703.13 MB|703 MB|4,233 KB/s|1,764 KB/s", "DvdWriter|DVDR|4,482.63 MB|0 MB|11,080 KB/s|11,080 KB/s"}, rows)
             End Sub)
         Menu.DriveDataButtonX.PerformClick()
         Assert.Single(closed)
