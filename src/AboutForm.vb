@@ -6,9 +6,10 @@ Public Class AboutForm
     End Sub
 
     Private Sub SystemButtonX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SystemButtonX.Click
-        Dim fr As SystemInfoForm = New SystemInfoForm
-        ' Modal and owned by this form, so the About box waits until it closes.
-        fr.ShowDialog(Me)
+        Using fr As SystemInfoForm = New SystemInfoForm
+            ' Modal and owned by this form, so the About box waits until it closes.
+            fr.ShowDialog(Me)
+        End Using
     End Sub
 
 End Class

@@ -276,7 +276,7 @@ Public Class DataCDForm
         ' if the disc is not blank or closed we will be either appending files to the disc (multisession)
         ' or overwriting/recoding a rewritable disc
         ' if CloseMultiSession is enabled, people will not be able to make another session on the disc
-        If MyBurner.Disc.IsBlank = False Then
+        If MyBurner.Disc.IsBlank = False AndAlso EraseCheckBox.Checked = False Then
             soundPlayer.Load()
             soundPlayer.Play()
             MsgBox("The disc is Not blank, please erase the disc before you proceed", MsgBoxStyle.Exclamation)
@@ -288,7 +288,9 @@ Public Class DataCDForm
         ' Set the buffer progress bar to 100% full just for looks
         BufferProgressBarX.Value = 100
 
-        ' Add the files and folder you want to write to the project
+        ' Add the files and folder you want to write to the project, which holds nothing from an earlier burn
+        MyBurner.ProjectFileSystem.Files.Clear()
+        MyBurner.ProjectFileSystem.Directories.Clear()
         For Each item As DevComponents.DotNetBar.Controls.ListViewItemEx In DataListViewEx.Items
             ' The ImageKey test is case-sensitive. Only items keyed exactly "folder" become
             ' directories, and every other item is added as a single file. For both, the visible
@@ -314,15 +316,16 @@ Public Class DataCDForm
         ' For large amounts of data, Hundreds of files, the scan/preparation can take a while
         ' Show the "working" cursor
         Me.Cursor = Cursors.WaitCursor
-        ' Logging is switched on before Test and Burn so that both are written to the log.
+        ' Logging is switched on before Test or Burn so that either is written to the log.
         Me.MyBurner.EnableLogging()
-        'Enable Test before burning if the Simulate is set to Yes
+        'Test without burning if the Simulate is set to Yes
         If SimulateCheckBox.Checked = True Then
             ' When simulating, the EraseDone handler is not attached and no erase is attempted,
             ' even if Erase is checked.
             ReportTextBoxX.AppendText(Now.ToLongTimeString + ": Simulating" + vbCrLf)
         Else
-            'Set Event Handler for EraseDone
+            'Set Event Handler for EraseDone, once
+            RemoveHandler MyBurner.EraseDone, AddressOf OnEraseDone
             AddHandler MyBurner.EraseDone, AddressOf OnEraseDone
             'Erase Drive
             If EraseCheckBox.Checked = True Then
@@ -335,22 +338,16 @@ Public Class DataCDForm
                 End If
             End If
         End If
-        ' Decoding Progress Bar Event Handler
-        AddHandler MyBurner.AudioDecoder, AddressOf OnAudioDecoder
-        ' Set Decoding Progress Bar done Event Handler
-        AddHandler MyBurner.AudioDecodeDone, AddressOf OnAudioDecodeDone
-
-        ' Test runs whether or not Simulate is checked. The Simulate box only decides whether the
-        ' erase step above is skipped.
-        MyBurner.Test()
-        ' Burn the files!
-        MyBurner.Burn()
-
-        'Start a Stopwatch when the Burn is done
+        'Start a Stopwatch before the Burn starts, so the reported time covers the burn
         TIME = New System.Diagnostics.Stopwatch
-        ' The stopwatch starts only after Burn returns, so the reported time covers what happens
-        ' after that call.
         TIME.Start()
+        ' A simulation only tests the burn; otherwise the files are burned.
+        If SimulateCheckBox.Checked = True Then
+            MyBurner.Test()
+        Else
+            ' Burn the files!
+            MyBurner.Burn()
+        End If
 
     End Sub
     Private Sub CancelButtonX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelButtonX.Click
@@ -388,8 +385,8 @@ Public Class DataCDForm
             MsgBox("Disc is full")
         End If
 
-        ' If error or successfull
-        If e.Status <> FoxSDK.Status.UserAborted Then
+        ' If successful
+        If e.Status = FoxSDK.Status.Success Then
             ' Create the sound to make the notification to the user
             Dim soundPlayer As New System.Media.SoundPlayer("sounds/finished.wav")
             ReportTextBoxX.AppendText(Now.ToLongTimeString + ": See 'Console.log' in ""Log"" folder for detailed report!" + vbCrLf)
@@ -416,11 +413,7 @@ Public Class DataCDForm
         TIME.Stop()
         CopyProgressBarX.Enabled = False
         Me.Cursor = Cursors.Default
-        ' Reset empties the data list and clears the report, so every message appended above in
-        ' this handler is wiped. Each finished burn also leaves an empty project.
-        Call Reset()
-        ' This is appended after Reset so the burn time stays in the report. TIME is read here, so
-        ' it must already have been created by the Burn click.
+        ' TIME was created by the Burn click before the burn started.
         ReportTextBoxX.AppendText(Now.ToLongTimeString + ": Burning Time: " + TIME.Elapsed.TotalSeconds.ToString() + " seconds!" + vbCrLf)
         CancelPressed = False
     End Sub
@@ -443,9 +436,8 @@ Public Class DataCDForm
 
     End Sub
     Private Sub OnVerifyDone(ByVal sender As Object, ByVal e As FoxSDK.VerifyDoneEventArgs) Handles MyBurner.VerifyDone
-        ' Only a UserAborted status takes the error branch; every other status is reported as
-        ' done.
-        If e.Status <> FoxSDK.Status.UserAborted Then
+        ' Only a Success status is reported as done; every other status takes the error branch.
+        If e.Status = FoxSDK.Status.Success Then
             ' Create the sound to make the notification to the user
             Dim soundPlayer As New System.Media.SoundPlayer("sounds/finished.wav")
             soundPlayer.Load()

@@ -385,7 +385,7 @@ Partial Class DiscAudioForm
         Me.CancelButtonX.ColorTable = DevComponents.DotNetBar.eButtonColor.OrangeWithBackground
         Me.CancelButtonX.Enabled = False
         Me.CancelButtonX.Image = CType(resources.GetObject("CancelButtonX.Image"), System.Drawing.Image)
-        Me.CancelButtonX.Location = New System.Drawing.Point(475, 488)
+        Me.CancelButtonX.Location = New System.Drawing.Point(475, 347)
         Me.CancelButtonX.Name = "CancelButtonX"
         Me.CancelButtonX.Size = New System.Drawing.Size(55, 36)
         Me.CancelButtonX.TabIndex = 6
@@ -395,7 +395,7 @@ Partial Class DiscAudioForm
         '
         Me.CopyButtonX.ColorTable = DevComponents.DotNetBar.eButtonColor.OrangeWithBackground
         Me.CopyButtonX.Image = CType(resources.GetObject("CopyButtonX.Image"), System.Drawing.Image)
-        Me.CopyButtonX.Location = New System.Drawing.Point(418, 488)
+        Me.CopyButtonX.Location = New System.Drawing.Point(418, 347)
         Me.CopyButtonX.Name = "CopyButtonX"
         Me.CopyButtonX.Size = New System.Drawing.Size(55, 36)
         Me.CopyButtonX.TabIndex = 5
@@ -613,14 +613,14 @@ Partial Class DiscAudioForm
         Me.ReportTextBoxX.Border.Class = "TextBoxBorder"
         Me.ReportTextBoxX.DisabledBackColor = System.Drawing.Color.White
         Me.ReportTextBoxX.ForeColor = System.Drawing.Color.Black
-        Me.ReportTextBoxX.Location = New System.Drawing.Point(2, 200)
+        Me.ReportTextBoxX.Location = New System.Drawing.Point(2, 246)
         Me.ReportTextBoxX.MaxLength = 99999999
         Me.ReportTextBoxX.Multiline = True
         Me.ReportTextBoxX.Name = "ReportTextBoxX"
         Me.ReportTextBoxX.PreventEnterBeep = True
         Me.ReportTextBoxX.ReadOnly = True
         Me.ReportTextBoxX.ScrollBars = System.Windows.Forms.ScrollBars.Both
-        Me.ReportTextBoxX.Size = New System.Drawing.Size(533, 242)
+        Me.ReportTextBoxX.Size = New System.Drawing.Size(533, 96)
         Me.ReportTextBoxX.TabIndex = 0
         Me.ReportTextBoxX.TabStop = False
         '
@@ -645,7 +645,7 @@ Partial Class DiscAudioForm
         Me.BufferProgressBarX.FadeEffect = True
         Me.BufferProgressBarX.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BufferProgressBarX.ForeColor = System.Drawing.Color.Black
-        Me.BufferProgressBarX.Location = New System.Drawing.Point(203, 177)
+        Me.BufferProgressBarX.Location = New System.Drawing.Point(245, 200)
         Me.BufferProgressBarX.MarqueeAnimationSpeed = 10
         Me.BufferProgressBarX.Name = "BufferProgressBarX"
         Me.BufferProgressBarX.ProgressType = DevComponents.DotNetBar.eProgressItemType.Marquee
@@ -660,7 +660,7 @@ Partial Class DiscAudioForm
         Me.DecodeProgressBarX.FadeEffect = True
         Me.DecodeProgressBarX.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DecodeProgressBarX.ForeColor = System.Drawing.Color.Black
-        Me.DecodeProgressBarX.Location = New System.Drawing.Point(161, 177)
+        Me.DecodeProgressBarX.Location = New System.Drawing.Point(245, 223)
         Me.DecodeProgressBarX.MarqueeAnimationSpeed = 10
         Me.DecodeProgressBarX.Name = "DecodeProgressBarX"
         Me.DecodeProgressBarX.ProgressType = DevComponents.DotNetBar.eProgressItemType.Marquee
@@ -673,7 +673,7 @@ Partial Class DiscAudioForm
         '
         Me.LabelsButtonX.ColorTable = DevComponents.DotNetBar.eButtonColor.OrangeWithBackground
         Me.LabelsButtonX.Image = CType(resources.GetObject("LabelsButtonX.Image"), System.Drawing.Image)
-        Me.LabelsButtonX.Location = New System.Drawing.Point(541, 488)
+        Me.LabelsButtonX.Location = New System.Drawing.Point(2, 347)
         Me.LabelsButtonX.Name = "LabelsButtonX"
         Me.LabelsButtonX.Size = New System.Drawing.Size(361, 36)
         Me.LabelsButtonX.TabIndex = 16
@@ -685,7 +685,7 @@ Partial Class DiscAudioForm
         '
         Me.CalcSizeLabelX.BackgroundStyle.Class = ""
         Me.CalcSizeLabelX.Enabled = False
-        Me.CalcSizeLabelX.Location = New System.Drawing.Point(477, 522)
+        Me.CalcSizeLabelX.Location = New System.Drawing.Point(364, 355)
         Me.CalcSizeLabelX.Name = "CalcSizeLabelX"
         Me.CalcSizeLabelX.Size = New System.Drawing.Size(54, 19)
         Me.CalcSizeLabelX.TabIndex = 17

@@ -67,8 +67,7 @@ Public Class DiscInfoForm
 
     Private Sub EjectButtonX_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles EjectButtonX.Click
         drive.EjectMedia()
-        drive.CloseTray()
-        ' Refresh after the tray closes again so the view matches whatever is loaded now.
+        ' Refresh after the tray opens so the view matches whatever is loaded now.
         DiscInfo()
     End Sub
 
@@ -249,9 +248,9 @@ Public Class DiscInfoForm
         ElseIf e > 1411000 Then
             Return "FS (12X) - 1.4 MB/s"
         ElseIf e > 706000 Then
-            Return "HS (5X) - 706 KB/s"
-        ElseIf e > 460800 Then
             Return "FS (8X) - 846 KB/s"
+        ElseIf e > 460800 Then
+            Return "HS (5X) - 706 KB/s"
         ElseIf e > 338000 Then
             Return "FS (6X) - 706 KB/s"
         Else

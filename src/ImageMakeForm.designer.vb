@@ -251,7 +251,7 @@ Partial Class ImageMakeForm
         Me.VerifyCheckBox.Checked = True
         Me.VerifyCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
         Me.VerifyCheckBox.Font = New System.Drawing.Font("Arial", 10.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.VerifyCheckBox.Location = New System.Drawing.Point(259, 8)
+        Me.VerifyCheckBox.Location = New System.Drawing.Point(382, 8)
         Me.VerifyCheckBox.Name = "VerifyCheckBox"
         Me.VerifyCheckBox.Size = New System.Drawing.Size(13, 23)
         Me.VerifyCheckBox.TabIndex = 43

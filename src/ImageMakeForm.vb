@@ -120,14 +120,20 @@ Public Class ImageMakeForm
         'If the user wants, set burn and verify
         If Me.VerifyCheckBox.Checked = True Then
             Me.MyBurner.SetBurnVerifyImage(True)
+        Else
+            Me.MyBurner.SetBurnVerifyImage(False)
         End If
         'If user wants, set auto eject
         If Me.EjectCheckBox.Checked = True Then
             Me.MyBurner.SetAutoEject(True)
+        Else
+            Me.MyBurner.SetAutoEject(False)
         End If
         'If user wants set shutdown
         If Me.ShutDownCheckBox.Checked = True Then
             Me.MyBurner.SetShutdown(True)
+        Else
+            Me.MyBurner.SetShutdown(False)
         End If
     End Sub
 
@@ -156,9 +162,8 @@ Public Class ImageMakeForm
         Else
             Me.WriteMessageTo = gAux.ErrorCodeToMessage(ErrCode) & vbCrLf
         End If
-        ' Always False, so the caller always takes its re-enable branch right after the burn
-        ' starts.
-        Return False
+        ' True once the burn has started; False sends the caller to its re-enable branch.
+        Return Not (ErrCode > 0)
     End Function
 
     ''' <summary>
@@ -282,8 +287,8 @@ Public Class ImageMakeForm
                     ' includes the start call.
                     Me.WatchTime = Stopwatch.StartNew()
 
-                    ' StartMaking always returns False, so this branch always runs. The controls
-                    ' come back while the burn goes on and reports through the events.
+                    ' StartMaking returns False when the burn could not start. Once it runs, the
+                    ' controls come back when it reports done.
                     If Me.StartMaking(oAspi, cDrv, False) = False Then
 
 
@@ -316,6 +321,8 @@ Public Class ImageMakeForm
         Me.CopyProgressBarX.Value = 0
         Me.WriteMessageTo = "Burn Done!" & vbCrLf
         Me.CopyProgressBarX.Text = gGlobal.TimeSpanHMS(e.TotalTime)
+        'enable the controls on the form
+        Me.ControlsEnabledState = True
 
         gGlobal = Nothing
     End Sub

@@ -180,6 +180,7 @@ Partial Class PropertiesForm
         '
         Me.CreatedDateTimeInput.BackgroundStyle.Class = ""
         Me.CreatedDateTimeInput.ButtonDropDown.Visible = True
+        Me.CreatedDateTimeInput.Location = New System.Drawing.Point(109, 115)
         '
         '
         '
@@ -209,6 +210,7 @@ Partial Class PropertiesForm
         '
         Me.ModifiedDateTimeInput.BackgroundStyle.Class = ""
         Me.ModifiedDateTimeInput.ButtonDropDown.Visible = True
+        Me.ModifiedDateTimeInput.Location = New System.Drawing.Point(109, 155)
         '
         '
         '
@@ -238,6 +240,7 @@ Partial Class PropertiesForm
         '
         Me.AccessedDateTimeInput.BackgroundStyle.Class = ""
         Me.AccessedDateTimeInput.ButtonDropDown.Visible = True
+        Me.AccessedDateTimeInput.Location = New System.Drawing.Point(109, 135)
         '
         '
         '

@@ -581,12 +581,13 @@ Namespace FoxSDK
         End Function
 
         ''' <summary>
-        ''' Checks, without writing, that the project fits on the disc.
+        ''' Simulates the burn on a worker: checks the disc and that the project fits, writes nothing, raises BurnDone.
         ''' </summary>
         Public Sub Test()
-            Dim size As Long = ProjectSize()
-            Trace("Test: " & size & " bytes for " & m_Disc.Folder.Capacity - m_Disc.Folder.Used & " free")
-            If size > m_Disc.Folder.Capacity - m_Disc.Folder.Used Then RaiseEvent ProjectNotEnoughSpace(Me, EventArgs.Empty)
+            Dim target As DriveFolder = m_Disc.Folder
+            Dim total As Long = ProjectSize()
+            Trace("Test: " & total & " bytes for " & target.Capacity - target.Used & " free")
+            Run("Test burn to " & target.Name, Sub() WriteSession(target, Nothing, total, ProcessType.Burn))
         End Sub
 
         ''' <summary>
@@ -607,6 +608,8 @@ Namespace FoxSDK
             ElseIf total > target.Capacity - target.Used Then
                 Raise(Sub() RaiseEvent ProjectNotEnoughSpace(Me, EventArgs.Empty))
                 Finish(Status.OutOfSpace, New List(Of String) From {"Not enough space on the disc."}, watch.Elapsed, target.Name)
+            ElseIf files Is Nothing Then
+                Finish(Status.Success, New List(Of String), watch.Elapsed, "Simulated, nothing written to " & target.Name)
             Else
                 If CopyFiles(files, total, target.DiscPath, type) Then target.AddSession()
                 Finish(Status.Success, New List(Of String), watch.Elapsed, files.Count & " files written to " & target.Name)
@@ -698,10 +701,6 @@ Namespace FoxSDK
 
         Public Sub EjectMedia()
             m_Source.SetTray(True)
-        End Sub
-
-        Public Sub CloseTray()
-            m_Source.SetTray(False)
         End Sub
 
         ''' <summary>

@@ -41,6 +41,47 @@ Public Class DataCDFormTests
     End Sub
 
     <Fact>
+    Public Sub SimulateWritesNothingEraseEmptiesTheDiscFirstAndAFullDiscIsNoSuccess()
+        Dim root As String = NewDrivesRoot()
+        Dim blank As String = AddDrive(root, "A", CD)
+        Dim used As String = AddDrive(root, "B", CD, "old.txt", "old")
+        AddDrive(root, "C", {"media=CDR", "capacity=2", "read=706000", "write=706000"})
+        Dim source As String = Path.Combine(root, "source")
+        Directory.CreateDirectory(source)
+        File.WriteAllText(Path.Combine(source, "readme.txt"), "read me")
+        File.WriteAllText(Path.Combine(source, "new.txt"), "new")
+        Dim form As New DataCDForm
+        form.Show()
+        ShowTab(form, 1)
+        Dim burns = Function() TextOf(form, "ReportTextBoxX").Split({"Burning Time"}, StringSplitOptions.None).Length - 1
+        form.AddDataFile(New String() {Path.Combine(source, "readme.txt")})
+        form.SimulateCheckBox.Checked = True
+        form.WriteComboTree.SelectedNode = form.WriteComboTree.Nodes(0)
+        form.CopyButtonX.PerformClick()
+        Pump(Function() burns() = 1)
+        Assert.Empty(Directory.GetFileSystemEntries(blank))
+        ' Erase on a disc that holds files; the burn writes only what the list holds now
+        form.SimulateCheckBox.Checked = False
+        form.EraseCheckBox.Checked = True
+        form.DataListViewEx.Items.Clear()
+        form.AddDataFile(New String() {Path.Combine(source, "new.txt")})
+        form.WriteComboTree.SelectedNode = form.WriteComboTree.Nodes(1)
+        ' The one message box to come is the full disc's
+        Dim boxes As List(Of String) = WhenShown("MessageBox")
+        form.CopyButtonX.PerformClick()
+        Pump(Function() burns() = 2)
+        Assert.Equal({"new.txt"}, Directory.GetFileSystemEntries(used).Select(AddressOf Path.GetFileName))
+        form.EraseCheckBox.Checked = False
+        form.WriteComboTree.SelectedNode = form.WriteComboTree.Nodes(2)
+        form.CopyButtonX.PerformClick()
+        Pump(Function() burns() = 3)
+        Assert.Single(boxes)
+        Dim report As String = TextOf(form, "ReportTextBoxX")
+        Assert.DoesNotContain("Done Burning!", report.Substring(report.IndexOf("Disc is full")))
+        form.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub LabelPrintAfterAPreviewGoesToThePrinterAgain()
         Dim form As New DataCDLabelPrintForm
         form.Show()

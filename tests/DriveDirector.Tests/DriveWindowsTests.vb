@@ -77,6 +77,8 @@ Public Class DriveWindowsTests
         Assert.Equal("0", TextOf(form, "labelUsedSpace"))
         Assert.Equal("703", TextOf(form, "labelFreeSpace"))
         Assert.Equal("HS (40X) - 4.1 MB/s", TextOf(form, "MaxReadLabel"))
+        form.EjectButtonX.PerformClick()
+        Assert.Contains("tray=open", File.ReadAllLines(Path.Combine(root, "C", "drive.ini")))
         Dim session As TreeNode = form.DiscInfoTreeView.Nodes(1)
         Assert.Equal("Session 2 - Data Mode 1", session.Text)
         Assert.Equal("Track 1, Data Mode 1 (Data)", session.Nodes(0).Text)
@@ -92,8 +94,8 @@ Public Class DriveWindowsTests
         Dim maxSpeed As MethodInfo = GetType(DiscInfoForm).GetMethod("MaxSpeed", BindingFlags.NonPublic Or BindingFlags.Instance)
         Dim speeds As New Dictionary(Of Double, String) From {
             {4233000, "HS (40X) - 4.1 MB/s"}, {4233001, "10X - 10 MB/s"}, {4232999, "HS (20X) - 4.1 MB/s"},
-            {2106000, "HS (16X) - 2.1 MB/s"}, {1764000, "FS (12X) - 1.4 MB/s"}, {1411000, "HS (5X) - 706 KB/s"},
-            {706000, "FS (8X) - 846 KB/s"}, {460800, "FS (6X) - 706 KB/s"}, {338000, "HS (4X) - 676 KB/s"}, {-1, "HS (4X) - 676 KB/s"}}
+            {2106000, "HS (16X) - 2.1 MB/s"}, {1764000, "FS (12X) - 1.4 MB/s"}, {1411000, "FS (8X) - 846 KB/s"},
+            {706000, "HS (5X) - 706 KB/s"}, {460800, "FS (6X) - 706 KB/s"}, {338000, "HS (4X) - 676 KB/s"}, {-1, "HS (4X) - 676 KB/s"}}
         For Each speed In speeds
             Assert.Equal(speed.Value, maxSpeed.Invoke(form, New Object() {speed.Key}))
         Next
@@ -122,12 +124,44 @@ Public Class DriveWindowsTests
         form.SourceComboTree.SelectedNode = form.SourceComboTree.Nodes(0)
         form.VerifyCheckBox.Checked = True
         form.ImageMakeButtonX.PerformClick()
+        ' No second image can be started until this one is done
+        Assert.False(form.ImageMakeButtonX.Enabled)
         Pump(Function() TextOf(form, "ReportTextBoxX").Contains("Burn Done!"))
+        Assert.True(form.ImageMakeButtonX.Enabled)
         Assert.Contains("Verify done: 0 errors.", TextOf(form, "ReportTextBoxX"))
         Using iso As FileStream = File.OpenRead("Test.iso"), reader As New DiscUtils.Iso9660.CDReader(iso, True), b As New StreamReader(reader.OpenFile("dir\b.txt", FileMode.Open))
             Assert.Equal("beta", b.ReadToEnd())
         End Using
+        ' Verify switched off again is not done on the next image
+        form.VerifyCheckBox.Checked = False
+        form.ImageMakeButtonX.PerformClick()
+        Pump(Function() TextOf(form, "ReportTextBoxX").Split({"Burn Done!"}, StringSplitOptions.None).Length = 3)
+        Assert.Single(TextOf(form, "ReportTextBoxX").Split({"Verify done"}, StringSplitOptions.None).Skip(1))
         form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ControlsShowInsideTheirPanelsWithoutCoveringEachOther()
+        NewDrivesRoot()
+        Dim audio As New DiscAudioForm, make As New ImageMakeForm, properties As New PropertiesForm
+        ' The Audio window's Burn tab
+        ShowTab(audio, 2)
+        AssertApart(audio, audio.CopyButtonX, audio.CancelButtonX, audio.LabelsButtonX, audio.CalcSizeLabelX, audio.CopyProgressBarX, audio.BufferProgressBarX, audio.DecodeProgressBarX)
+        AssertApart(make, make.VerifyCheckBox, make.ErrorLabelX, make.Controls.Find("ErrorIntegerInput", True)(0), make.EjectCheckBox, make.ShutDownCheckBox)
+        AssertApart(properties, properties.NameTextBoxX, properties.CreatedDateTimeInput, properties.ModifiedDateTimeInput, properties.AccessedDateTimeInput)
+    End Sub
+
+    ''' <summary>
+    ''' Shows the window: each control lies inside its panel, and no other one covers its middle.
+    ''' </summary>
+    Private Sub AssertApart(ByVal form As Form, ParamArray controls As Control())
+        form.Show()
+        For Each c As Control In controls
+            Assert.True(c.Parent.ClientRectangle.Contains(c.Bounds), c.Name & " lies outside its panel")
+            Dim middle As New Drawing.Point(c.Left + c.Width \ 2, c.Top + c.Height \ 2)
+            Assert.DoesNotContain(controls, Function(o) o IsNot c AndAlso o.Bounds.Contains(middle))
+        Next
+        form.Dispose()
     End Sub
 
     <Fact>
