@@ -110,9 +110,9 @@ Public Class DiscCopyForm
             AddHandler .Process, AddressOf Me.ProcessEvent
             .Copy(SourceDisc, TargetDisc)
         End With
-        ' Keeps this handler running until BurnDoneEvent re-enables CopyButtonX or the form is disposed. DoEvents lets the
-        ' BeginInvoke calls from the burner's events run, so the stopwatch stops only after the
-        ' copy reports done.
+        ' Keeps this handler running until BurnDoneEvent re-enables CopyButtonX or the form is
+        ' disposed. DoEvents lets the BeginInvoke calls from the burner's events run, so the
+        ' stopwatch stops only after the copy reports done.
         While Not CopyButtonX.Enabled AndAlso Not Me.IsDisposed
             Application.DoEvents()
         End While
