@@ -6,8 +6,8 @@ Imports FoxSDK
 Public Class BurnDiscImageForm
     Private WithEvents MyBurner As Burner
 
-    Private Sub ReportAppend(ByVal e As String)
-        ReportTextBoxX.AppendText(Now.ToLongTimeString + ": " + e + vbCrLf)
+    Private Sub ReportAppend(ByVal Text As String)
+        ReportTextBoxX.AppendText(Now.ToLongTimeString + ": " + Text + vbCrLf)
     End Sub
 
     Private Sub BurnDiscImageForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

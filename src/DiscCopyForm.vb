@@ -3,18 +3,18 @@ Public Class DiscCopyForm
     Private DummyBool, FlagOk As Boolean
     Dim WithEvents MyBurner As FoxSDK.Burner
 
-    Private Sub ReportAppend(ByVal e As String)
-        ReportTextBoxX.AppendText(e + Environment.NewLine)
+    Private Sub ReportAppend(ByVal Text As String)
+        ReportTextBoxX.AppendText(Text + Environment.NewLine)
     End Sub
-    Private Sub SetDummy(ByVal e As Boolean)
-        DummyBool = e
+    Private Sub SetDummy(ByVal Value As Boolean)
+        DummyBool = Value
     End Sub
-    Private Sub SetErrors(ByVal e As Integer)
-        ErrorIntegerInput.Value = e
+    Private Sub SetErrors(ByVal Errors As Integer)
+        ErrorIntegerInput.Value = Errors
     End Sub
-    Private Sub EnableCancel(ByVal e As Integer)
+    Private Sub EnableCancel(ByVal Value As Integer)
     End Sub
-    Private Sub SetBurnStatusLabel(ByVal e As String)
+    Private Sub SetBurnStatusLabel(ByVal Status As String)
     End Sub
     Private Sub ResetProgress()
         CopyProgressBarX.Value = 0
@@ -50,12 +50,12 @@ Public Class DiscCopyForm
         ' Closes the form whether or not a copy was running.
         Me.Dispose()
     End Sub
-    Private Function ConvertBytestoMB(ByVal e As Double) As String
+    Private Function ConvertBytestoMB(ByVal Bytes As Double) As String
         ' Decimal units. For example, 734,003,200 gives "734MB" and 4,700,000,000 gives "4.7GB".
-        If e < 1000000000 Then
-            Return Math.Round(e / 1000000, 0).ToString + "MB"
+        If Bytes < 1000000000 Then
+            Return Math.Round(Bytes / 1000000, 0).ToString + "MB"
         Else
-            Return Math.Round(e / 1000000000, 2).ToString + "GB"
+            Return Math.Round(Bytes / 1000000000, 2).ToString + "GB"
         End If
     End Function
     Private Sub CopyButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyButtonX.Click

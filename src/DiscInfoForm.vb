@@ -40,8 +40,8 @@ Public Class DiscInfoForm
     ''' <summary>
     ''' Opens the tray of the drive.
     ''' </summary>
-    Private Sub OpenDrives(ByVal e As Burner)
-        e.EjectMedia()
+    Private Sub OpenDrives(ByVal Device As Burner)
+        Device.EjectMedia()
     End Sub
 
     ''' <summary>
@@ -232,26 +232,26 @@ Public Class DiscInfoForm
             CloseSessionButtonX.Enabled = False
         End If
     End Sub
-    Private Function MaxSpeed(ByVal e As Double) As String
+    Private Function MaxSpeed(ByVal Speed As Double) As String
         ' Branches run from the highest threshold down and the first match wins. The exact 4233000
         ' test must stay ahead of the greater-than test, or that value falls to the 20X branch.
         ' For example, 1500000 passes the 1411000 test and returns the 12X text; zero or a
         ' negative value returns the last text.
-        If e = 4233000 Then
+        If Speed = 4233000 Then
             Return "HS (40X) - 4.1 MB/s"
-        ElseIf e > 4233000 Then
+        ElseIf Speed > 4233000 Then
             Return "10X - 10 MB/s"
-        ElseIf e > 2106000 Then
+        ElseIf Speed > 2106000 Then
             Return "HS (20X) - 4.1 MB/s"
-        ElseIf e > 1764000 Then
+        ElseIf Speed > 1764000 Then
             Return "HS (16X) - 2.1 MB/s"
-        ElseIf e > 1411000 Then
+        ElseIf Speed > 1411000 Then
             Return "FS (12X) - 1.4 MB/s"
-        ElseIf e > 706000 Then
+        ElseIf Speed > 706000 Then
             Return "FS (8X) - 846 KB/s"
-        ElseIf e > 460800 Then
+        ElseIf Speed > 460800 Then
             Return "HS (5X) - 706 KB/s"
-        ElseIf e > 338000 Then
+        ElseIf Speed > 338000 Then
             Return "FS (6X) - 706 KB/s"
         Else
             Return "HS (4X) - 676 KB/s"

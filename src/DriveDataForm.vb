@@ -18,8 +18,8 @@ Public Class DriveDataForm
         End While
     End Sub
 
-    Private Function ToMB(ByVal e As Long) As String
-        Return (e / 1048576).ToString("N2") + " MB"
+    Private Function ToMB(ByVal Bytes As Long) As String
+        Return (Bytes / 1048576).ToString("N2") + " MB"
     End Function
 
     Private Sub OKButtonX_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OKButtonX.Click

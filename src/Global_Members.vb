@@ -37,15 +37,15 @@ Public Class Global_Members
         Return CDRoms
     End Function
 
-    Public Function ErrorCodeToMessage(ByVal e As ErrorCode) As String
-        Return e.ToString
+    Public Function ErrorCodeToMessage(ByVal Code As ErrorCode) As String
+        Return Code.ToString
     End Function
 
     ''' <summary>
     ''' Shows a time as hh:mm:ss; the hours go past 24 rather than into days.
     ''' </summary>
-    Public Function TimeSpanHMS(ByVal e As TimeSpan) As String
-        Return String.Format("{0:00}:{1:00}:{2:00}", Math.Floor(e.TotalHours), e.Minutes, e.Seconds)
+    Public Function TimeSpanHMS(ByVal Time As TimeSpan) As String
+        Return String.Format("{0:00}:{1:00}:{2:00}", Math.Floor(Time.TotalHours), Time.Minutes, Time.Seconds)
     End Function
 End Class
 

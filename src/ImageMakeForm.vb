@@ -20,10 +20,10 @@ Public Class ImageMakeForm
     ''' </summary>
     ''' <value>String. Displays a string in ReportBox</value>
     Private WriteOnly Property WriteMessageTo As String
-        Set(ByVal e As String)
+        Set(ByVal value As String)
             ' Appends and never replaces, so the log grows for the life of the form. Callers add
             ' their own line breaks.
-            Me.ReportTextBoxX.Text &= e
+            Me.ReportTextBoxX.Text &= value
         End Set
     End Property
 
@@ -32,11 +32,11 @@ Public Class ImageMakeForm
     ''' </summary>
     ''' <value>Boolean. True enables controls, False disables them</value>
     Private WriteOnly Property ControlsEnabledState As Boolean
-        Set(ByVal e As Boolean)
+        Set(ByVal value As Boolean)
             ' Only these three are toggled. Close and the option boxes stay usable during a run.
-            ImageMakeButtonX.Enabled = e
-            RefreshButtonX.Enabled = e
-            SourceComboTree.Enabled = e
+            ImageMakeButtonX.Enabled = value
+            RefreshButtonX.Enabled = value
+            SourceComboTree.Enabled = value
         End Set
     End Property
 
@@ -45,8 +45,8 @@ Public Class ImageMakeForm
     ''' </summary>
     ''' <value>Integer. </value>
     Private WriteOnly Property ProgressMinimum As Integer
-        Set(ByVal e As Integer)
-            CopyProgressBarX.Minimum = e
+        Set(ByVal value As Integer)
+            CopyProgressBarX.Minimum = value
         End Set
     End Property
 
@@ -56,10 +56,10 @@ Public Class ImageMakeForm
     ''' </summary>
     ''' <value>Integer. </value>
     Private WriteOnly Property ProgressMaximum As Integer
-        Set(ByVal e As Integer)
-            ' Value and Maximum both become e, which leaves the bar full.
-            CopyProgressBarX.Value = e
-            CopyProgressBarX.Maximum = e
+        Set(ByVal value As Integer)
+            ' Value and Maximum are both set to it, which leaves the bar full.
+            CopyProgressBarX.Value = value
+            CopyProgressBarX.Maximum = value
         End Set
     End Property
 
@@ -67,22 +67,22 @@ Public Class ImageMakeForm
     ''' <summary>
     ''' Shows a message to the user
     ''' </summary>
-    ''' <param name="e">String. The message to be shown</param>
-    ''' <param name="o">MessageBoxIcon. The icon to be shown. Defined by using an enum from MessageBoxIcon enum</param>
+    ''' <param name="Message">String. The message to be shown</param>
+    ''' <param name="Icon">MessageBoxIcon. The icon to be shown. Defined by using an enum from MessageBoxIcon enum</param>
     ''' <remarks></remarks>
-    Private Sub ShowMessageToUser(ByVal e As String, ByVal o As MessageBoxIcon)
+    Private Sub ShowMessageToUser(ByVal Message As String, ByVal Icon As MessageBoxIcon)
         ' Only Error, Information and Warning show a box; any other icon shows nothing. The
         ' Warning box's button choice is not returned.
-        Select Case o
+        Select Case Icon
 
             Case MessageBoxIcon.Error
-                MessageBox.Show("Error! " & e, My.Application.Info.AssemblyName, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                MessageBox.Show("Error! " & Message, My.Application.Info.AssemblyName, MessageBoxButtons.OK, MessageBoxIcon.Error)
 
             Case MessageBoxIcon.Information
-                MessageBox.Show("Info. " & e, My.Application.Info.AssemblyName, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                MessageBox.Show("Info. " & Message, My.Application.Info.AssemblyName, MessageBoxButtons.OK, MessageBoxIcon.Information)
 
             Case MessageBoxIcon.Warning
-                MessageBox.Show("Warning! " & e, My.Application.Info.AssemblyName, MessageBoxButtons.AbortRetryIgnore, MessageBoxIcon.Warning)
+                MessageBox.Show("Warning! " & Message, My.Application.Info.AssemblyName, MessageBoxButtons.AbortRetryIgnore, MessageBoxIcon.Warning)
         End Select
     End Sub
 

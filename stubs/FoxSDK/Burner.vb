@@ -54,8 +54,8 @@ Namespace FoxSDK
         ''' The value's name as words.
         ''' </summary>
         <Runtime.CompilerServices.Extension()>
-        Public Function GetDescription(ByVal e As [Enum]) As String
-            Return e.ToString().Replace("_", " ")
+        Public Function GetDescription(ByVal value As [Enum]) As String
+            Return value.ToString().Replace("_", " ")
         End Function
     End Module
 
@@ -67,16 +67,16 @@ Namespace FoxSDK
             m_Code = code
         End Sub
 
-        Public Shared Widening Operator CType(ByVal e As ErrorCode) As Integer
-            Return e.m_Code
+        Public Shared Widening Operator CType(ByVal code As ErrorCode) As Integer
+            Return code.m_Code
         End Operator
 
-        Public Shared Operator >(ByVal e As ErrorCode, ByVal code As Integer) As Boolean
-            Return e.m_Code > code
+        Public Shared Operator >(ByVal left As ErrorCode, ByVal code As Integer) As Boolean
+            Return left.m_Code > code
         End Operator
 
-        Public Shared Operator <(ByVal e As ErrorCode, ByVal code As Integer) As Boolean
-            Return e.m_Code < code
+        Public Shared Operator <(ByVal left As ErrorCode, ByVal code As Integer) As Boolean
+            Return left.m_Code < code
         End Operator
 
         Public Overrides Function ToString() As String
