@@ -49,29 +49,6 @@ Public Class Global_Members
     End Function
 End Class
 
-''' <summary>
-''' The windows of the program, looked up by name.
-''' </summary>
-Public Class MDI
-    Public Shared ReadOnly Property ActiveMdiEmbeddedFormsParent As TabGroupHistory
-        Get
-            Return New TabGroupHistory
-        End Get
-    End Property
-End Class
-
-Public Class TabGroupHistory
-    ''' <summary>
-    ''' The open window of that name, or Nothing.
-    ''' </summary>
-    Public Function SearchNameChildFromNodeHistory(ByVal name As String) As Form
-        For Each f As Form In Application.OpenForms
-            If f.Name = name Then Return f
-        Next
-        Return Nothing
-    End Function
-End Class
-
 Public Class FLAGS
     ' Where the last image was set to be written
     Public Shared imagePath As String

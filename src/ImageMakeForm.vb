@@ -220,15 +220,13 @@ Public Class ImageMakeForm
             For Each disk In gDM.GetCDRoms
                 ' The handle is kept as an Int64 in Tag. The Make click and SetImageProperties
                 ' DirectCast Tag to Int64, so Tag must stay a boxed Int64.
-                Dim ftp As Int64 = CDROM.FromHandle(disk)
-                Dim tempDrv As CDROM = CDROM.Copy(CDROM.FromHandle(ftp))
+                Dim DriveHandle As Int64 = CDROM.FromHandle(disk)
+                Dim tempDrv As CDROM = CDROM.Copy(CDROM.FromHandle(DriveHandle))
                 Dim tempNode As New DevComponents.AdvTree.Node(tempDrv.GetDrivePath & " - " & tempDrv.ID)
-                tempNode.Tag = ftp
+                tempNode.Tag = DriveHandle
                 Me.SourceComboTree.Nodes.Add(tempNode)
             Next
         End If
-
-        gDM = Nothing
     End Sub
 
     ''' <summary>
@@ -237,7 +235,7 @@ Public Class ImageMakeForm
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub MakeMakeButtonX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImageMakeButtonX.Click
+    Private Sub ImageMakeButtonX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImageMakeButtonX.Click
         Try
             If Me.MyBurner.BurnerDataStruct.DriveInfo.Disktype >= 1 Then
                 MessageBox.Show("No Disc in Burner.", My.Application.Info.AssemblyName, MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -245,12 +243,6 @@ Public Class ImageMakeForm
 
                 ' With no drive selected the click does nothing and shows no message.
                 If Me.SourceComboTree.SelectedNode IsNot Nothing Then
-                    'set the ebbeded parent
-                    Dim mdiParent = MDI.ActiveMdiEmbeddedFormsParent
-                    Dim aux As New TabGroupHistory
-
-                    Dim root = mdiParent.SearchNameChildFromNodeHistory(Me.Name)
-
                     'Disable the controls
                     Me.ControlsEnabledState = False
 
@@ -307,11 +299,8 @@ Public Class ImageMakeForm
 
 
     Private Sub MyBurner_Event_BurnReading(ByVal sender As System.Object, ByVal e As FoxSDK.ProcessEventArgs) Handles MyBurner.Event_BurnReading
-        Dim gGlobal As New Global_Members
         Me.CopyProgressBarX.Value = e.Progress
         Me.WriteMessageTo = e.Info & vbCrLf
-
-        gGlobal = Nothing
     End Sub
 
     Private Sub MyBurner_Event_BurnDone(ByVal sender As System.Object, ByVal e As FoxSDK.BurnDoneEventArgs) Handles MyBurner.Event_BurnDone
@@ -323,16 +312,12 @@ Public Class ImageMakeForm
         Me.CopyProgressBarX.Text = gGlobal.TimeSpanHMS(e.TotalTime)
         'enable the controls on the form
         Me.ControlsEnabledState = True
-
-        gGlobal = Nothing
     End Sub
 
     Private Sub MyBurner_Event_TimerTick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBurner.Event_TimerTick
         Dim gGlobal As New Global_Members
         ' Shows the form's own stopwatch time, not a time taken from the event.
         Me.CopyProgressBarX.Text = gGlobal.TimeSpanHMS(Me.WatchTime.Elapsed)
-
-        gGlobal = Nothing
     End Sub
 
     Private Sub MyBurner_Event_VerifyError(ByVal sender As System.Object, ByVal e As FoxSDK.VerifyErrorEventArgs) Handles MyBurner.Event_VerifyError
