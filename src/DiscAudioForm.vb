@@ -5,7 +5,7 @@ Imports System.IO.Path
 
 Public Class DiscAudioForm
 #Region "Local Variables"
-#Region "Feilds"
+#Region "Fields"
     Dim m_stw As System.Diagnostics.Stopwatch
     Dim DoAudio As Boolean
     Dim DoData As Boolean

@@ -31,9 +31,8 @@ Public Class DiscCopyForm
     Private Sub CancelButtonX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelButtonX.Click
         If Not MyBurner Is Nothing Then
             If MyBurner.State <> FoxSDK.State.Complete Then
-                ' Integer to Boolean: 1 gives True here and 0 gives False below, so FlagOk is True
-                ' only while the abort is pending.
-                FlagOk = 1
+                ' FlagOk is True only while the abort is pending.
+                FlagOk = True
                 MyBurner.Abort()
                 CopyProgressBarX.Value = 0
                 CopyProgressBarX.Style = ProgressBarStyle.Blocks
@@ -43,7 +42,7 @@ Public Class DiscCopyForm
                 Do
                 Loop Until MyBurner.State = FoxSDK.State.Aborted Or MyBurner.State = FoxSDK.State.Complete
                 ReportAppend("Burn Aborted.")
-                FlagOk = 0
+                FlagOk = False
             End If
         End If
 

@@ -96,7 +96,7 @@ Public Class DiscInfoForm
 
             'open tray if drive is open and no media
             '(can be changed in settings menu)
-            If Not Not AppSettings.Load Then
+            If AppSettings.Load Then
                 If disc.Status = DiscState.NO_MEDIA Then OpenDrives(backupOpen)
             End If
 
@@ -218,14 +218,10 @@ Public Class DiscInfoForm
             MaxWriteLabel.Text = "---"
             MaxBurnLabel.Text = "---"
             labelStatus.Text = "---"
-            MaxReadLabel.Text = "---"
-            MaxWriteLabel.Text = "---"
-            MaxBurnLabel.Text = "---"
             labelVendorID.Text = "---"
             labelFreeSpace.Text = "---"
             labelUsedSpace.Text = "---"
             labelSize.Text = "---"
-            labelStatus.Text = "---"
             labelUpcEanCode.Text = "---"
             DiscInfoTreeView.ImageIndex = 6
             DiscInfoTreeView.SelectedImageIndex = 6
